@@ -7,6 +7,7 @@ Public Class Formulaire
                                 ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Affichage de la form
+        Me.Visible = False ' sous Mono, Show ne fait rien pendant Load si la form n'est pas d'abord masquée
         Me.Show()
 
         ' Saisie des notes

@@ -6,7 +6,8 @@ Imports ExempleParamStat
 Imports Xunit
 
 ' Drives the program through its default form, My.Forms.Formulaire, answering each modal InputBox
-' or MsgBox with the next of the queued answers: the note to type, or the button to press.
+' or MsgBox with the next of the queued answers: the note to type, or the button to press. A MsgBox's
+' text is read from msgbox_text, the field of Mono's message box form that holds it.
 Public Class FormulaireTests
     Implements IDisposable
 

@@ -23,6 +23,11 @@ Public Class FormulaireTests
         End Get
     End Property
 
+    ' Mean, variance and standard deviation as the form shows them.
+    Private Shared Function Resultats() As String()
+        Return {Fenetre.tbxMoy.Text, Fenetre.tbxVar.Text, Fenetre.tbxSigma.Text}
+    End Function
+
     Private Sub Repondre(ParamArray textes() As String)
         For Each texte In textes
             reponses.Enqueue(texte)
@@ -39,11 +44,10 @@ Public Class FormulaireTests
         Dim dialogue = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If dialogue Is Nothing OrElse dialogue Is dernier OrElse reponses.Count = 0 Then Return
         dernier = dialogue
-        Dim message = dialogue.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim saisie = dialogue.Controls.OfType(Of TextBox)().FirstOrDefault()
         Dim reponse = reponses.Dequeue()
         If saisie Is Nothing Then
-            vus.Add(message.GetValue(dialogue))
+            vus.Add(dialogue.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogue))
             dialogue.Controls.OfType(Of Button)().First(Function(b) b.Text = reponse).PerformClick()
         Else
             vus.Add(dialogue.Controls.OfType(Of Label)().First().Text)
@@ -72,12 +76,12 @@ Public Class FormulaireTests
         Demarrer("")
         Fenetre.tbxNotes.Text = "10;14"
         Fenetre.btnCalculer.PerformClick()
-        Assert.Equal({"12", "4", "2"}, {Fenetre.tbxMoy.Text, Fenetre.tbxVar.Text, Fenetre.tbxSigma.Text})
+        Assert.Equal({"12", "4", "2"}, Resultats())
 
         Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
         Fenetre.tbxNotes.Text = "9,5;10,5"
         Fenetre.btnCalculer.PerformClick()
-        Assert.Equal({"10", "0,25", "0,5"}, {Fenetre.tbxMoy.Text, Fenetre.tbxVar.Text, Fenetre.tbxSigma.Text})
+        Assert.Equal({"10", "0,25", "0,5"}, Resultats())
     End Sub
 
     <Fact>
@@ -87,8 +91,8 @@ Public Class FormulaireTests
         Repondre("8", "Yes", "12", "No")
         Fenetre.btnNouvelleSaisie.PerformClick()
 
-        Assert.Equal({"8;12", "", "", ""},
-                     {Fenetre.tbxNotes.Text, Fenetre.tbxMoy.Text, Fenetre.tbxVar.Text, Fenetre.tbxSigma.Text})
+        Assert.Equal("8;12", Fenetre.tbxNotes.Text)
+        Assert.Equal({"", "", ""}, Resultats())
     End Sub
 
     <Fact>
@@ -113,7 +117,7 @@ Public Class FormulaireTests
         Repondre("OK")
         Fenetre.btnCalculer.PerformClick()
         Assert.Equal("Traitement impossible : aucune note n'est saisie !", vus.Last())
-        Assert.Equal({"", "", ""}, {Fenetre.tbxMoy.Text, Fenetre.tbxVar.Text, Fenetre.tbxSigma.Text})
+        Assert.Equal({"", "", ""}, Resultats())
     End Sub
 
 End Class

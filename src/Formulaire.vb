@@ -37,7 +37,7 @@ Public Class Formulaire
         ' Sinon -> message
         If Not Notes = "" Then
             ' Explosion de la chaine de toutes les notes saisies dans le tableau aNotes()
-            aNotes = Notes.Split(Chr(59))
+            aNotes = Notes.Split(";"c)
             ' Récupération du nombre de notes saisies
             Nb_Notes = aNotes.Length
             ' The upper bound is Nb_Notes - 1, giving one slot per note.
